@@ -504,6 +504,18 @@ Partial Public Class dsHCP
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IstStatusNull() As Boolean
+            Return Me.IsNull(Me.tablelstViewHCP.tStatusColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDisplayNameNull() As Boolean
+            Return Me.IsNull(Me.tablelstViewHCP.DisplayNameColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsnGrpPracNoNull() As Boolean
             Return Me.IsNull(Me.tablelstViewHCP.nGrpPracNoColumn)
         End Function

@@ -11,6 +11,13 @@ Partial Public Class dsHCP
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabletblAddress = CType(Me.Table, tblAddressDataTable)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
         Public Sub SettPhPosCodeNull()
             Me(Me.tabletblAddress.tPhPosCodeColumn) = Global.System.Convert.DBNull
         End Sub
@@ -132,6 +139,64 @@ Partial Public Class dsHCP
                 Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_tblMHCP_tblAddress")), tblMHCPRow())
             End If
         End Function
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class tblValueListRow
+        Inherits Global.System.Data.DataRow
+
+        Private tabletblValueList As tblValueListDataTable
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabletblValueList = CType(Me.Table, tblValueListDataTable)
+        End Sub
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class tblMHCPRow
+        Inherits Global.System.Data.DataRow
+
+        Private tabletblMHCP As tblMHCPDataTable
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabletblMHCP = CType(Me.Table, tblMHCPDataTable)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property id() As Long
+            Get
+                Return CType(Me(Me.tabletblMHCP.idColumn), Long)
+            End Get
+            Set(ByVal value As Long)
+                Me(Me.tabletblMHCP.idColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property FK_AddressID() As Long
+            Get
+                Try
+                    Return CType(Me(Me.tabletblMHCP.FK_AddressIDColumn), Long)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FK_AddressID' in table 'tblMHCP' is DBNull.", e)
+                End Try
+            End Get
+            Set(ByVal value As Long)
+                Me(Me.tabletblMHCP.FK_AddressIDColumn) = value
+            End Set
+        End Property
     End Class
 
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _

@@ -533,7 +533,7 @@ Namespace dsHCPTableAdapters
                 End If
             End Try
             If ((returnValue Is Nothing)  _
-                        OrElse (returnValue.GetType Is Global.GetType(Global.System.DBNull))) Then
+                        OrElse (returnValue.GetType Is GetType(Global.System.DBNull))) Then
                 Return New Global.System.Nullable(Of Long)()
             Else
                 Return New Global.System.Nullable(Of Long)(CType(returnValue,Long))

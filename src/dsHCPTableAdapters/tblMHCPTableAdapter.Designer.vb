@@ -319,7 +319,7 @@ Namespace dsHCPTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = Global.HCPdll.My.MySettings.Default.conRENVATRO
+            Me._connection.ConnectionString = Global.HCPdll.My.MySettings.Default.conEMED
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -1,0 +1,34 @@
+''' <summary>The grid's jobs, through frmHCPMainGrid as the example shows it.</summary>
+<Collection("HCPdll")>
+Public Class MainGridTests
+    Implements IDisposable
+
+    Public Sub New()
+        Database.Clear()
+        Ui.Messages.Clear()
+        Ui.Answers.Clear()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui.Run(AddressOf Ui.CloseAll)
+    End Sub
+
+    Private Shared Function ShowGrid(Optional ByVal tag As String = Nothing) As HCPdll.frmHCPMainGrid
+        Dim grid As New HCPdll.frmHCPMainGrid
+        grid.Tag = tag
+        grid.Show()
+        Return grid
+    End Function
+
+    <Fact>
+    Public Sub ListsOneRowPerPractitioner()
+        Database.AddPractitioner("1000001", "Naidoo")
+        Database.AddPractitioner("1000002", "Smith", "Smith Practice")
+        Ui.Run(Sub()
+                   Dim grid = ShowGrid()
+                   Dim view = Ui.Field(Of DataGridView)(grid, "DataGridView1")
+                   Assert.Equal(2, view.Rows.Count)
+                   Assert.Equal({"1000001", "1000002"}, view.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("nPracNo").Value)).OrderBy(Function(s) s))
+               End Sub)
+    End Sub
+End Class
