@@ -13,9 +13,8 @@ Public Module Ui
     Public ReadOnly Answers As New Queue(Of DialogResult)
     Public ReadOnly Messages As New List(Of String)
     Private host As Control
-    Private ReadOnly started As Boolean = Start()
 
-    Private Function Start() As Boolean
+    Private Sub Start()
         Dim ready As New ManualResetEvent(False)
         Dim t As New Thread(
             Sub()
@@ -33,8 +32,7 @@ Public Module Ui
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
         ready.WaitOne()
-        Return True
-    End Function
+    End Sub
 
     Private Sub AnswerMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
@@ -48,6 +46,7 @@ Public Module Ui
     ''' <summary>Runs body on the UI thread and lets the windows it opened settle.</summary>
     Public Sub Run(ByVal body As Action)
         Dim failure As Exception = Nothing
+        If host Is Nothing Then Start()
         host.Invoke(New MethodInvoker(
             Sub()
                 Try
@@ -72,9 +71,9 @@ Public Module Ui
         Return Application.OpenForms.OfType(Of T)().LastOrDefault()
     End Function
 
-    ''' <summary>Reads a private field of a form, as its designer declares it.</summary>
+    ''' <summary>Reads a control or component of a form, as its designer declares it (WithEvents).</summary>
     Public Function Field(Of T)(ByVal owner As Object, ByVal name As String) As T
-        Return CType(owner.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public).GetValue(owner), T)
+        Return CType(owner.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public).GetValue(owner), T)
     End Function
 
     Public Sub CloseAll()
@@ -106,6 +105,9 @@ Public Class Database
         server = Process.Start(info)
         Dim line As String = server.StandardOutput.ReadLine()
         If line Is Nothing OrElse Not line.Contains("listening") Then Throw New InvalidOperationException("SqlServerStub did not start: " & line)
+        Dim drain As New Thread(Sub() server.StandardOutput.ReadToEnd())
+        drain.IsBackground = True
+        drain.Start()
     End Sub
 
     Public Shared Function Query(ByVal sql As String, ParamArray values As Object()) As DataTable
