@@ -90,16 +90,28 @@ End Module
 Public Class Database
     Implements IDisposable
 
-    Public Const ConnectionString As String = "Data Source=127.0.0.1,14330;Initial Catalog=HCP;User ID=hcp;Password=hcp"
+    Public Shared ConnectionString As String
     Private ReadOnly server As Process
 
+    ''' <summary>
+    ''' Starts the stand-in on a free port and points the library's conEMED setting at it, so a
+    ''' running example or another test run is left alone.
+    ''' </summary>
     Public Sub New()
         Dim root As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(Database).Assembly.Location), "..", "..", "..", ".."))
-        Dim file As String = Path.Combine(Path.GetTempPath(), "hcpdll-tests.db")
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port As Integer = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        ConnectionString = "Data Source=127.0.0.1," & port & ";Initial Catalog=HCP;User ID=hcp;Password=hcp"
+        Dim settingsType As Type = GetType(HCPdll.frmHCPMainGrid).Assembly.GetType("HCPdll.My.MySettings")
+        Dim settings As Object = settingsType.GetProperty("Default").GetValue(Nothing)
+        settingsType.GetProperty("Item", {GetType(String)}).SetValue(settings, ConnectionString, {"conEMED"})
+        Dim file As String = Path.Combine(Path.GetTempPath(), "hcpdll-tests-" & port & ".db")
         If IO.File.Exists(file) Then IO.File.Delete(file)
         Dim info As New ProcessStartInfo("dotnet") With {
-            .Arguments = String.Format("""{0}"" 14330 ""{1}"" ""{2}""",
-                Path.Combine(root, "stubs", "SqlServer", "bin", "Debug", "net10.0", "SqlServerStub.dll"), file,
+            .Arguments = String.Format("""{0}"" {1} ""{2}"" ""{3}""",
+                Path.Combine(root, "stubs", "SqlServer", "bin", "Debug", "net10.0", "SqlServerStub.dll"), port, file,
                 Path.Combine(root, "src", "HCPdll.sql")),
             .UseShellExecute = False, .RedirectStandardOutput = True}
         server = Process.Start(info)
@@ -147,6 +159,7 @@ Public Class Database
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If Not server.HasExited Then server.Kill()
+        server.WaitForExit()
     End Sub
 End Class
 
