@@ -195,8 +195,8 @@ Public Class frmHCPMainGrid
     End Sub
 
     Private Sub ts_sort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ts_sort.Click
-        'sort by name, must add in a group by if needed 
-        bsHCP.Sort = "DisplayName, nGrpPracNo"
+        ' Sort by the practice name the DisplayName column shows, then the group practice no.
+        bsHCP.Sort = "tPracticeName, nGrpPracNo"
 
     End Sub
 

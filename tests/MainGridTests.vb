@@ -31,4 +31,20 @@ Public Class MainGridTests
                    Assert.Equal({"1000001", "1000002"}, view.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("nPracNo").Value)).OrderBy(Function(s) s))
                End Sub)
     End Sub
+
+    Private Shared Function PracNos(ByVal view As DataGridView) As String()
+        Return view.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("nPracNo").Value)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub SortsByShownNameThenGroupPracticeNo()
+        Database.AddPractitioner("1000001", "Naidoo", "Zulu Practice")
+        Database.AddPractitioner("1000002", "Smith", "Alpha Practice", "2000002")
+        Database.AddPractitioner("1000003", "Jones", "Alpha Practice", "2000001")
+        Ui.Run(Sub()
+                   Dim grid = ShowGrid()
+                   Ui.Field(Of ToolStripMenuItem)(grid, "ts_sort").PerformClick()
+                   Assert.Equal({"1000003", "1000002", "1000001"}, PracNos(Ui.Field(Of DataGridView)(grid, "DataGridView1")))
+               End Sub)
+    End Sub
 End Class
