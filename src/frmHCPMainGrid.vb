@@ -127,7 +127,7 @@ Public Class frmHCPMainGrid
         Me.BindingContext(LstViewHCPBindingSource.DataSource, "lstViewHCP").EndCurrentEdit()
         DsHCP.EnforceConstraints = False
         ' ClearBeforeFill is set, so the table is emptied before it is reloaded.
-        LstViewHCPTableAdapter.Fill(DsHCP.lstViewHCP)
+        TblMHCPTableAdapter1.FillByDisplayName(DsHCP.tblMHCP)
         DataGridView1.Refresh()
         DataGridView1.Parent.Refresh()
     End Sub

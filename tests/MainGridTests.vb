@@ -47,4 +47,15 @@ Public Class MainGridTests
                    Assert.Equal({"1000003", "1000002", "1000001"}, PracNos(Ui.Field(Of DataGridView)(grid, "DataGridView1")))
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub RefreshShowsPractitionerAddedMeanwhile()
+        Database.AddPractitioner("1000001", "Naidoo")
+        Ui.Run(Sub()
+                   Dim grid = ShowGrid()
+                   Database.AddPractitioner("1000002", "Smith")
+                   Ui.Field(Of ToolStripMenuItem)(grid, "ts_Refresh").PerformClick()
+                   Assert.Equal({"1000001", "1000002"}, PracNos(Ui.Field(Of DataGridView)(grid, "DataGridView1")).OrderBy(Function(s) s))
+               End Sub)
+    End Sub
 End Class
