@@ -206,6 +206,7 @@ Partial Class frmHCPMainGrid
         '
         Me.ShowAllLabel.Name = "ShowAllLabel"
         Me.ShowAllLabel.Size = New System.Drawing.Size(0, 17)
+        Me.ShowAllLabel.Text = "Show All"
         '
         'FilterStatusLabel
         '

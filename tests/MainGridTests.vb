@@ -58,4 +58,37 @@ Public Class MainGridTests
                    Assert.Equal({"1000001", "1000002"}, PracNos(Ui.Field(Of DataGridView)(grid, "DataGridView1")).OrderBy(Function(s) s))
                End Sub)
     End Sub
+
+    ''' <summary>Clicks a filter column's header button, as a user would, and picks an item of its list.</summary>
+    Private Shared Sub ChooseFilter(ByVal view As DataGridView, ByVal column As String, ByVal item As String)
+        Dim header As Drawing.Rectangle = view.GetCellDisplayRectangle(view.Columns(column).Index, -1, False)
+        GetType(DataGridView).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(view, {New MouseEventArgs(MouseButtons.Left, 1, header.Right - 10, header.Top + header.Height \ 2, 0)})
+        Dim list As ListBox = view.Controls.OfType(Of ListBox)().Single()
+        list.SelectedIndex = list.Items.IndexOf(item)
+        GetType(ListBox).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub FiltersByHeaderDropDownsAndShowsAll()
+        Database.AddPractitioner("1000001", "Smith")
+        Database.AddPractitioner("1000002", "Smith")
+        Database.AddPractitioner("1000003", "Naidoo")
+        Ui.Run(Sub()
+                   Dim grid = ShowGrid()
+                   Dim view = Ui.Field(Of DataGridView)(grid, "DataGridView1")
+                   Dim showAll = Ui.Field(Of ToolStripStatusLabel)(grid, "ShowAllLabel")
+                   Dim status = Ui.Field(Of ToolStripStatusLabel)(grid, "FilterStatusLabel")
+                   Assert.False(status.Visible OrElse showAll.Visible)
+                   ChooseFilter(view, "TSurnameDataGridViewTextBoxColumn", "Smith")
+                   ChooseFilter(view, "nPracNo", "1000002")
+                   Assert.Equal({"1000002"}, PracNos(view))
+                   Assert.Equal("Filtered: 1 of 3 records", status.Text)
+                   Assert.True(status.Visible AndAlso showAll.Visible)
+                   Assert.Equal("Show All", showAll.Text)
+                   showAll.PerformClick()
+                   Assert.Equal(3, view.Rows.Count)
+                   Assert.False(status.Visible OrElse showAll.Visible)
+               End Sub)
+    End Sub
 End Class
