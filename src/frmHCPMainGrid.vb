@@ -167,7 +167,6 @@ Public Class frmHCPMainGrid
     Private Sub DeleteMultipleRows()
         Dim XRemovedPracsCount As Integer
         Dim xSelectedRow As DataGridViewRow
-        Dim xRowIdx As Integer
         Dim xDeletedpracLICNO As Integer
         Dim xDeletedpracAECNO As Integer
         Dim xAnswer As MsgBoxResult
@@ -184,11 +183,11 @@ Public Class frmHCPMainGrid
                 TblMHCPTableAdapter1.Delete(xDeletedpracLICNO)
                 TblAddressTableAdapter1.Delete(xDeletedpracAECNO)
             Next
-            ' Walk SelectedRows backwards, because each Remove shrinks the collection and a
-            ' forward index would skip rows or run past the end.
-            For xRowIdx = DataGridView1.SelectedRows.Count - 1 To 0 Step -1
-                DataGridView1.Rows.Remove(DataGridView1.SelectedRows(xRowIdx))
-            Next xRowIdx
+            ' Take the selected rows' data rows first, because each removal can rebuild the grid's
+            ' rows and selection (Mono's grid does), so SelectedRows would miss rows or run past the end.
+            For Each xRow As DataRow In DataGridView1.SelectedRows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, DataRowView).Row).ToList()
+                xRow.Delete()
+            Next
         Else
             LstViewHCPBindingSource.CancelEdit()
         End If

@@ -91,4 +91,34 @@ Public Class MainGridTests
                    Assert.False(status.Visible OrElse showAll.Visible)
                End Sub)
     End Sub
+
+    ''' <summary>Sends a key to a control the way the message loop does.</summary>
+    Private Shared Sub PressKey(ByVal target As Control, ByVal key As Keys)
+        Dim m As Message = Message.Create(target.Handle, &H100, New IntPtr(key), IntPtr.Zero)
+        If Not target.PreProcessMessage(m) Then
+            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {m})
+        End If
+    End Sub
+
+    <Fact>
+    Public Sub DeletesSelectedPractitionersOnOkOnly()
+        Database.AddPractitioner("1000001", "Naidoo")
+        Database.AddPractitioner("1000002", "Smith")
+        Database.AddPractitioner("1000003", "Jones")
+        Ui.Run(Sub()
+                   Dim grid = ShowGrid()
+                   Dim view = Ui.Field(Of DataGridView)(grid, "DataGridView1")
+                   view.Rows(0).Selected = True
+                   view.Rows(2).Selected = True
+                   Ui.Answers.Enqueue(DialogResult.Cancel)
+                   PressKey(view, Keys.Delete)
+                   Assert.Equal({"1000001", "1000002", "1000003"}, PracNos(view))
+                   Assert.Equal(3, Database.Query("SELECT id FROM tblAddress").Rows.Count)
+                   Ui.Field(Of ToolStripMenuItem)(grid, "cmDelete").PerformClick()
+                   Assert.Equal({"1000002"}, PracNos(view))
+               End Sub)
+        Assert.Equal("1000002", Database.Query("SELECT nPracNo FROM tblMHCP").Rows.Cast(Of DataRow).Single()(0))
+        Assert.Equal(1, Database.Query("SELECT id FROM tblAddress").Rows.Count)
+        Assert.Equal(2, Ui.Messages.Count)
+    End Sub
 End Class
