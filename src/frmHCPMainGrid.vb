@@ -37,9 +37,10 @@ Public Class frmHCPMainGrid
     End Sub
 
     ''' <summary>
-    ''' Runs again after every filter change, so the status labels follow the current filter.
+    ''' Runs again after every change of the grid's list (a filter, a delete, a refresh), so the status
+    ''' labels follow the current filter; Mono's grid raises DataBindingComplete on none of them.
     ''' </summary>
-    Private Sub dataGridView1_DataBindingComplete(ByVal sender As Object, ByVal e As DataGridViewBindingCompleteEventArgs) Handles DataGridView1.DataBindingComplete
+    Private Sub dataGridView1_DataBindingComplete(ByVal sender As Object, ByVal e As EventArgs) Handles DataGridView1.DataBindingComplete, bsHCP.ListChanged
         Dim filterStatus As String = DataGridViewAutoFilter.DataGridViewAutoFilterColumnHeaderCell.GetFilterStatus(DataGridView1)
         If (String.IsNullOrEmpty(filterStatus)) Then
             ShowAllLabel.Visible = False

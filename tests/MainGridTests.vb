@@ -121,4 +121,24 @@ Public Class MainGridTests
         Assert.Equal(1, Database.Query("SELECT id FROM tblAddress").Rows.Count)
         Assert.Equal(2, Ui.Messages.Count)
     End Sub
+
+    <Fact>
+    Public Sub FilterStatusFollowsDeleteAndRefresh()
+        Database.AddPractitioner("1000001", "Smith")
+        Database.AddPractitioner("1000002", "Smith")
+        Database.AddPractitioner("1000003", "Naidoo")
+        Ui.Run(Sub()
+                   Dim grid = ShowGrid()
+                   Dim view = Ui.Field(Of DataGridView)(grid, "DataGridView1")
+                   Dim status = Ui.Field(Of ToolStripStatusLabel)(grid, "FilterStatusLabel")
+                   ChooseFilter(view, "TSurnameDataGridViewTextBoxColumn", "Smith")
+                   view.ClearSelection()
+                   view.Rows(0).Selected = True
+                   Ui.Field(Of ToolStripMenuItem)(grid, "cmDelete").PerformClick()
+                   Assert.Equal("Filtered: 1 of 2 records", status.Text)
+                   Database.AddPractitioner("1000004", "Smith")
+                   Ui.Field(Of ToolStripMenuItem)(grid, "ts_Refresh").PerformClick()
+                   Assert.Equal("Filtered: 2 of 3 records", status.Text)
+               End Sub)
+    End Sub
 End Class
