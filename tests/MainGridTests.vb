@@ -141,4 +141,102 @@ Public Class MainGridTests
                    Assert.Equal("Filtered: 2 of 3 records", status.Text)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ViewOnlyDisablesMaintenance()
+        Ui.Run(Sub()
+                   For Each tag As String In {"ViewOnly", Nothing}
+                       Dim grid = ShowGrid(tag)
+                       For Each item In {"MaintenanceToolStripMenuItem", "ts_AddNew", "ts_Maintenance"}
+                           Assert.Equal(tag Is Nothing, Ui.Field(Of ToolStripMenuItem)(grid, item).Enabled)
+                       Next
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GoesToTypedPracticeNo()
+        Database.AddPractitioner("1000001", "Naidoo")
+        Dim id = Database.AddPractitioner("1000002", "Smith")
+        Ui.Run(Sub()
+                   Dim grid = ShowGrid()
+                   Dim view = Ui.Field(Of DataGridView)(grid, "DataGridView1")
+                   Dim box = Ui.Field(Of TextBox)(grid, "TextBox3")
+                   box.Text = "9999999"
+                   Ui.Leave(box, view)
+                   Assert.Equal("The practice was not found", Ui.Field(Of Label)(grid, "Label2").Text)
+                   Assert.Empty(Ui.Messages)
+                   ChooseFilter(view, "TSurnameDataGridViewTextBoxColumn", "Naidoo")
+                   box.Text = "1000002"
+                   Ui.Leave(box, view)
+                   Assert.Equal("You have a filter on that might preclude you from finding the practice", Ui.Messages.Single())
+                   Ui.Field(Of ToolStripStatusLabel)(grid, "ShowAllLabel").PerformClick()
+                   Ui.Leave(box, view)
+                   Assert.Equal("1000002", view.SelectedRows.Cast(Of DataGridViewRow).Single().Cells("nPracNo").Value)
+                   Dim add = Ui.OpenForm(Of HCPdll.frmHCPAdd)()
+                   Assert.Equal("View HCP", add.Text)
+                   Assert.Equal(id, Ui.Field(Of HCPdll.dsHCP)(add, "DsHCP1").tblMHCP.Single().id)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExportsHeadersAndRowsToExcel()
+        Database.AddPractitioner("1000001", "Naidoo")
+        Database.AddPractitioner("1000002", "Smith", "Smith Practice")
+        Dim written As New IO.StringWriter()
+        Dim console As IO.TextWriter = System.Console.Out
+        Dim expected As New List(Of String)
+        System.Console.SetOut(written)
+        Try
+            Ui.Run(Sub()
+                       Dim grid = ShowGrid()
+                       Dim view = Ui.Field(Of DataGridView)(grid, "DataGridView1")
+                       expected.Add(String.Join(",", view.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText)))
+                       For Each row As DataGridViewRow In view.Rows
+                           expected.Add(String.Join(",", row.Cells.Cast(Of DataGridViewCell).Select(Function(c) Convert.ToString(c.Value))))
+                       Next
+                       Ui.Field(Of ToolStripMenuItem)(grid, "ts_Excell").PerformClick()
+                   End Sub)
+        Finally
+            System.Console.SetOut(console)
+        End Try
+        Assert.Equal(expected, IO.File.ReadAllLines(written.ToString().Trim()))
+        Assert.Contains("Smith Practice", expected(2))
+    End Sub
+
+    <Fact>
+    Public Sub QuitClosesGrid()
+        Ui.Run(Sub()
+                   Dim grid = ShowGrid()
+                   Ui.Field(Of ToolStripMenuItem)(grid, "ts_Quit").PerformClick()
+                   Assert.True(grid.IsDisposed)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GoToAndDeleteFollowSortedFilteredGrid()
+        Dim naidoo = Database.AddPractitioner("1000001", "Naidoo", "Zulu Practice")
+        Database.AddPractitioner("1000002", "Smith", "Beta Practice")
+        Database.AddPractitioner("1000003", "Smith", "Alpha Practice")
+        Database.AddPractitioner("1000004", "Smith", "Gamma Practice")
+        Ui.Run(Sub()
+                   Dim grid = ShowGrid()
+                   Dim view = Ui.Field(Of DataGridView)(grid, "DataGridView1")
+                   Ui.Field(Of ToolStripMenuItem)(grid, "ts_sort").PerformClick()
+                   ChooseFilter(view, "TSurnameDataGridViewTextBoxColumn", "Smith")
+                   Assert.Equal({"1000003", "1000002", "1000004"}, PracNos(view))
+                   view.ClearSelection()
+                   view.Rows(0).Selected = True
+                   view.Rows(2).Selected = True
+                   PressKey(view, Keys.Delete)
+                   Assert.Equal({"1000002"}, PracNos(view))
+                   Ui.Field(Of ToolStripStatusLabel)(grid, "ShowAllLabel").PerformClick()
+                   Dim box = Ui.Field(Of TextBox)(grid, "TextBox3")
+                   box.Text = "1000001"
+                   Ui.Leave(box, view)
+                   Assert.Equal(naidoo, Ui.Field(Of HCPdll.dsHCP)(Ui.OpenForm(Of HCPdll.frmHCPAdd)(), "DsHCP1").tblMHCP.Single().id)
+               End Sub)
+        Assert.Equal({"1000001", "1000002"}, Database.Query("SELECT nPracNo FROM tblMHCP ORDER BY nPracNo").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+        Assert.Equal(2, Database.Query("SELECT id FROM tblAddress").Rows.Count)
+    End Sub
 End Class
