@@ -37,9 +37,10 @@ Public Class frmHCPMainGrid
     End Sub
 
     ''' <summary>
-    ''' Runs again after every filter change, so the status labels follow the current filter.
+    ''' Runs again after every change of the grid's list (a filter, a delete, a refresh), so the status
+    ''' labels follow the current filter; Mono's grid raises DataBindingComplete on none of them.
     ''' </summary>
-    Private Sub dataGridView1_DataBindingComplete(ByVal sender As Object, ByVal e As DataGridViewBindingCompleteEventArgs) Handles DataGridView1.DataBindingComplete
+    Private Sub dataGridView1_DataBindingComplete(ByVal sender As Object, ByVal e As EventArgs) Handles DataGridView1.DataBindingComplete, bsHCP.ListChanged
         Dim filterStatus As String = DataGridViewAutoFilter.DataGridViewAutoFilterColumnHeaderCell.GetFilterStatus(DataGridView1)
         If (String.IsNullOrEmpty(filterStatus)) Then
             ShowAllLabel.Visible = False
@@ -127,7 +128,7 @@ Public Class frmHCPMainGrid
         Me.BindingContext(LstViewHCPBindingSource.DataSource, "lstViewHCP").EndCurrentEdit()
         DsHCP.EnforceConstraints = False
         ' ClearBeforeFill is set, so the table is emptied before it is reloaded.
-        LstViewHCPTableAdapter.Fill(DsHCP.lstViewHCP)
+        TblMHCPTableAdapter1.FillByDisplayName(DsHCP.tblMHCP)
         DataGridView1.Refresh()
         DataGridView1.Parent.Refresh()
     End Sub
@@ -167,7 +168,6 @@ Public Class frmHCPMainGrid
     Private Sub DeleteMultipleRows()
         Dim XRemovedPracsCount As Integer
         Dim xSelectedRow As DataGridViewRow
-        Dim xRowIdx As Integer
         Dim xDeletedpracLICNO As Integer
         Dim xDeletedpracAECNO As Integer
         Dim xAnswer As MsgBoxResult
@@ -184,19 +184,19 @@ Public Class frmHCPMainGrid
                 TblMHCPTableAdapter1.Delete(xDeletedpracLICNO)
                 TblAddressTableAdapter1.Delete(xDeletedpracAECNO)
             Next
-            ' Walk SelectedRows backwards, because each Remove shrinks the collection and a
-            ' forward index would skip rows or run past the end.
-            For xRowIdx = DataGridView1.SelectedRows.Count - 1 To 0 Step -1
-                DataGridView1.Rows.Remove(DataGridView1.SelectedRows(xRowIdx))
-            Next xRowIdx
+            ' Take the selected rows' data rows first, because each removal can rebuild the grid's
+            ' rows and selection (Mono's grid does), so SelectedRows would miss rows or run past the end.
+            For Each xRow As DataRow In DataGridView1.SelectedRows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, DataRowView).Row).ToList()
+                xRow.Delete()
+            Next
         Else
             LstViewHCPBindingSource.CancelEdit()
         End If
     End Sub
 
     Private Sub ts_sort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ts_sort.Click
-        'sort by name, must add in a group by if needed 
-        bsHCP.Sort = "DisplayName, nGrpPracNo"
+        ' Sort by the practice name the DisplayName column shows, then the group practice no.
+        bsHCP.Sort = "tPracticeName, nGrpPracNo"
 
     End Sub
 
