@@ -6,10 +6,14 @@ Public Class frmHCPAdd
         Dim tblAdd As Data.DataRow
         Dim tblMHCP As Data.DataRow
         Dim xAdd As Integer
-        ' Raises Validating on the control with focus, so its error state is set before the checks
-        ' below.
-        Me.Validate() 'Try to force a validating event ....
         ValidateMandatoryItems()
+        ' Moving the focus raises Validating on the control that still has it (Mono's Validate
+        ' does nothing), so its value and error state are set before the checks below.
+        TabControl1.Focus() 'Try to force a validating event ....
+        ' Each check overwrites xErr, so an error still shown on a checked box counts too.
+        For Each box As Control In New Control() {tbSurname, tbInnitials, tbTitle, cbType, tbGroupPracticeNo, tbPracticeNo, tbPartnerNo, mtbRegDate, tbStatus, cbProvince, cbLanguage, cbPayMethod}
+            If ErrorProvider1.GetError(box) <> "" Then xErr = "Error"
+        Next
         If xErr = "Error" Then
             MsgBox("Errors must be corrected before the record can be saved")
             Exit Sub
@@ -203,7 +207,11 @@ Public Class frmHCPAdd
 
         ' The group practice number must be numeric and at most 7 characters long.
         NumField(sender)
-        LenField(sender, 7)
+        If ErrorProvider1.GetError(sender) = "" Then LenField(sender, 7)
+        ' Surname, initials and title may be blank with a group practice number: check them again.
+        tbSurname_Validating(tbSurname, Nothing)
+        tbInnitials_Validating(tbInnitials, Nothing)
+        tbTitle_Validating(tbTitle, Nothing)
 
         ' GetError returns an empty string when no error is set, so the lookup runs only when the
         ' box carries no error text.
@@ -329,13 +337,13 @@ Public Class frmHCPAdd
     Private Sub tbPracticeNo_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) _
             Handles tbPracticeNo.Validating
         NumField(sender)
-        LenField(sender, 7)
+        If ErrorProvider1.GetError(sender) = "" Then LenField(sender, 7)
     End Sub
 
     Private Sub tbPartnerNo_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) _
             Handles tbPartnerNo.Validating
         NumField(sender)
-        LenField(sender, 2)
+        If ErrorProvider1.GetError(sender) = "" Then LenField(sender, 2)
     End Sub
 
     Private Sub mtbRegDate_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) _

@@ -1,0 +1,160 @@
+''' <summary>The add, view and edit jobs, through frmHCPAdd as frmHCPMainGrid opens it.</summary>
+<Collection("HCPdll")>
+Public Class AddFormTests
+    Implements IDisposable
+
+    Public Sub New()
+        Database.Clear()
+        Ui.Messages.Clear()
+        Ui.Answers.Clear()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui.Run(AddressOf Ui.CloseAll)
+    End Sub
+
+    ''' <summary>Maintenance > Add new HCP on a shown grid.</summary>
+    Private Shared Function OpenAdd() As HCPdll.frmHCPAdd
+        Dim grid As New HCPdll.frmHCPMainGrid
+        grid.Show()
+        Ui.Field(Of ToolStripMenuItem)(grid, "ts_AddNew").PerformClick()
+        Application.DoEvents()
+        Return Ui.OpenForm(Of HCPdll.frmHCPAdd)()
+    End Function
+
+    ''' <summary>Opens the grid's current row with View/Edit.</summary>
+    Private Shared Function OpenView() As HCPdll.frmHCPAdd
+        Dim grid As New HCPdll.frmHCPMainGrid
+        grid.Show()
+        Ui.Field(Of ToolStripMenuItem)(grid, "cmView").PerformClick()
+        Application.DoEvents()
+        Return Ui.OpenForm(Of HCPdll.frmHCPAdd)()
+    End Function
+
+    ''' <summary>Goes to a box, as a user tabbing in, and types into it; leaving it validates it.</summary>
+    Private Shared Function Type(ByVal form As Form, ByVal box As String, ByVal text As String) As Control
+        Dim c = Ui.Field(Of Control)(form, box)
+        c.Focus()
+        Application.DoEvents()
+        c.Text = text
+        Return c
+    End Function
+
+    ''' <summary>Goes to a combo box, which fills its list on entering, and picks the item shown as text.</summary>
+    Private Shared Function Pick(ByVal form As Form, ByVal box As String, ByVal item As String) As ComboBox
+        Dim c = Ui.Field(Of ComboBox)(form, box)
+        c.Focus()
+        Application.DoEvents()
+        c.SelectedIndex = c.FindStringExact(item)
+        Return c
+    End Function
+
+    Private Shared Sub FillIn(ByVal form As Form, Optional ByVal surname As String = "Naidoo", Optional ByVal initials As String = "AB", Optional ByVal title As String = "Dr")
+        Type(form, "tbSurname", surname)
+        Type(form, "tbInnitials", initials)
+        Type(form, "tbTitle", title)
+        Pick(form, "cbType", "54- Dentist")
+        Type(form, "tbGroupPracticeNo", "5555")
+        Type(form, "tbPracticeNo", "1000001")
+        Type(form, "tbPartnerNo", "01")
+        Type(form, "mtbRegDate", "01/02/2020")
+        Type(form, "tbStatus", "Active")
+        Pick(form, "cbProvince", "Gauteng")
+        Pick(form, "cbPayMethod", "EFT")
+        Pick(form, "cbLanguage", "English")
+        Ui.Field(Of TabControl)(form, "TabControl1").SelectedIndex = 2
+        Application.DoEvents()
+        Type(form, "tbPhyAd1", "1 Main Road")
+        Type(form, "tbPosAd1", "PO Box 1")
+    End Sub
+
+    Private Shared Sub Save(ByVal form As Form)
+        Ui.Field(Of ToolStripMenuItem)(form, "ts_SaveRecord").PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub AddsAddressThenPractitionerAndTurnsReadOnly()
+        Ui.Run(Sub()
+                   Dim form = OpenAdd()
+                   FillIn(form)
+                   Save(form)
+                   Assert.False(Ui.Field(Of ToolStripMenuItem)(form, "ts_SaveRecord").Visible)
+                   Assert.True(Ui.Field(Of TextBox)(form, "tbSurname").ReadOnly)
+                   Assert.True(Ui.Field(Of MaskedTextBox)(form, "mtbRegDate").ReadOnly)
+               End Sub)
+        Assert.Empty(Ui.Messages)
+        Dim address = Database.Query("SELECT id, tPhAd1, tPosAd1 FROM tblAddress").Rows.Cast(Of DataRow).Single()
+        Dim practitioner = Database.Query("SELECT * FROM tblMHCP").Rows.Cast(Of DataRow).Single()
+        Assert.Equal("1 Main Road", address("tPhAd1"))
+        Assert.Equal("PO Box 1", address("tPosAd1"))
+        Assert.Equal(address("id"), practitioner("FK_AddressID"))
+        Assert.Equal(54L, practitioner("fk_Values_Dicipline"))
+        Assert.Equal("English", practitioner("tLanguage"))
+        Assert.Equal(#1/2/2020#, practitioner("dRegStartDate"))
+        Assert.Equal(Environment.UserDomainName & "\" & Environment.UserName, practitioner("tLUPUser"))
+        Assert.InRange(CDate(practitioner("tLUPDate")), Now.AddMinutes(-1), Now)
+    End Sub
+    <Fact>
+    Public Sub SaveWithAnErrorLeftOnABoxWritesNothing()
+        Ui.Run(Sub()
+                   Dim form = OpenAdd()
+                   FillIn(form)
+                   Ui.Field(Of TabControl)(form, "TabControl1").SelectedIndex = 0
+                   Type(form, "tbPracticeNo", "12345678")
+                   Type(form, "tbPartnerNo", "02")
+                   Type(form, "tbStatus", "Active")
+                   Save(form)
+                   Assert.True(Ui.Field(Of ToolStripMenuItem)(form, "ts_SaveRecord").Visible)
+               End Sub)
+        Assert.Equal({"Errors must be corrected before the record can be saved"}, Ui.Messages)
+        Assert.Empty(Database.Query("SELECT id FROM tblAddress").Rows)
+        Assert.Empty(Database.Query("SELECT id FROM tblMHCP").Rows)
+    End Sub
+
+    Private Shared Function ErrorAfterLeaving(ByVal form As Form, ByVal box As String, ByVal text As String) As String
+        Dim c = Type(form, box, text)
+        Ui.Field(Of Control)(form, "tbTitle").Focus()
+        Application.DoEvents()
+        Return Ui.Field(Of ErrorProvider)(form, "ErrorProvider1").GetError(c)
+    End Function
+
+    <Fact>
+    Public Sub NumberBoxesMustBeNumericAndShortEnough()
+        Ui.Run(Sub()
+                   Dim form = OpenAdd()
+                   For Each box In {"tbPracticeNo", "tbGroupPracticeNo"}
+                       Assert.Equal("Field Lentgh is only 7 long.", ErrorAfterLeaving(form, box, "12345678"))
+                       Assert.Equal("Field must contain numeric digits", ErrorAfterLeaving(form, box, "12a"))
+                       Assert.Equal("", ErrorAfterLeaving(form, box, "1234567"))
+                   Next
+                   Assert.Equal("Field Lentgh is only 2 long.", ErrorAfterLeaving(form, "tbPartnerNo", "123"))
+                   Assert.Equal("", ErrorAfterLeaving(form, "tbPartnerNo", "12"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MandatoryAndDateBoxesAreChecked()
+        Ui.Run(Sub()
+                   Dim form = OpenAdd()
+                   Assert.Equal("Mandatory Field - Can not be blank", ErrorAfterLeaving(form, "tbStatus", ""))
+                   Assert.Equal("", ErrorAfterLeaving(form, "tbStatus", "Active"))
+                   Assert.Equal("Field must be a date", ErrorAfterLeaving(form, "mtbRegDate", "99/99/2020"))
+                   Assert.Equal("", ErrorAfterLeaving(form, "mtbRegDate", "01/02/2020"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NamesMayBeBlankOnlyWithAGroupPracticeNo()
+        Ui.Run(Sub()
+                   Dim form = OpenAdd()
+                   For Each box In {"tbSurname", "tbInnitials", "tbTitle"}
+                       Assert.Equal("Mandatory Field - Can not be blank", ErrorAfterLeaving(form, box, ""))
+                   Next
+                   FillIn(form, "", "", "")
+                   Save(form)
+               End Sub)
+        Assert.Empty(Ui.Messages)
+        Assert.Equal("", Convert.ToString(Database.Query("SELECT tSurname FROM tblMHCP").Rows.Cast(Of DataRow).Single()(0)))
+    End Sub
+End Class
