@@ -10,10 +10,10 @@ Public Class ReadOnlyComboProvider
         If value Then
             box.BackColor = SystemColors.Control
             box.ForeColor = SystemColors.GrayText
-            AddHandler box.KeyDown, AddressOf Box_KeyDown
-            AddHandler box.KeyPress, AddressOf Box_KeyPress
-            AddHandler box.DropDown, AddressOf Box_DropDown
-            AddHandler box.MouseWheel, AddressOf Box_MouseWheel
+            ' A disabled box takes no typing, picking or dropping down (Mono's ComboBox acts on the
+            ' arrow keys before its KeyDown handlers could stop them).
+            box.Enabled = False
+            AddHandler box.BackColorChanged, AddressOf Box_BackColorChanged
         Else
             box.DropDownStyle = ComboBoxStyle.DropDown
             box.BackColor = Color.White
@@ -21,27 +21,12 @@ Public Class ReadOnlyComboProvider
         End If
     End Sub
 
-    Private Shared Function IsReadOnly(ByVal sender As Object) As Boolean
-        Return DirectCast(sender, ComboBox).BackColor = SystemColors.Control
-    End Function
-
-    Private Sub Box_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
-        If IsReadOnly(sender) AndAlso e.KeyCode <> Keys.Tab Then
-            e.Handled = True
-            e.SuppressKeyPress = True
+    ''' <summary>Another BackColor (SetAllforEdit sets White) makes the box editable again.</summary>
+    Private Sub Box_BackColorChanged(ByVal sender As Object, ByVal e As EventArgs)
+        Dim box As ComboBox = DirectCast(sender, ComboBox)
+        If box.BackColor <> SystemColors.Control Then
+            box.Enabled = True
+            RemoveHandler box.BackColorChanged, AddressOf Box_BackColorChanged
         End If
-    End Sub
-
-    Private Sub Box_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
-        If IsReadOnly(sender) Then e.Handled = True
-    End Sub
-
-    Private Sub Box_DropDown(ByVal sender As Object, ByVal e As EventArgs)
-        If IsReadOnly(sender) Then DirectCast(sender, ComboBox).DroppedDown = False
-    End Sub
-
-    Private Sub Box_MouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs)
-        Dim wheel As HandledMouseEventArgs = TryCast(e, HandledMouseEventArgs)
-        If wheel IsNot Nothing AndAlso IsReadOnly(sender) Then wheel.Handled = True
     End Sub
 End Class

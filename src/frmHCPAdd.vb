@@ -59,6 +59,10 @@ Public Class frmHCPAdd
     End Sub
 
     Private Sub frmHCPAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's bindings ignore the date boxes' format string, so their dates are formatted here.
+        For Each box As MaskedTextBox In New MaskedTextBox() {mtbRegDate, mtbRegEndDate, mtbSusDate, mtbSusEndDate}
+            AddHandler box.DataBindings("Text").Format, AddressOf DateBox_Format
+        Next
         If Me.Text = "View HCP" Then
             SetAllReadOnly(Me)
             'Set the Edit record toolstrip to visible....
@@ -84,6 +88,10 @@ Public Class frmHCPAdd
             TextBox1.Text = My.User.Name
             TextBox2.Text = Now.ToString
         End If
+    End Sub
+
+    Private Sub DateBox_Format(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If TypeOf e.Value Is Date Then e.Value = CDate(e.Value).ToString("d")
     End Sub
 
     ''' <summary>
@@ -221,9 +229,9 @@ Public Class frmHCPAdd
             sqlComm = New SqlClient.SqlCommand(xQuery, con)
             sqlComm.Parameters.AddWithValue("@GrpPracNo", CStr(sender.text))
             con.Open()
-            ' With no matching group practice the scalar is Nothing and the name box is cleared.
+            ' With no matching group practice (Nothing) or no name (DBNull) the name box is cleared.
             ' When several rows match, the first row's name is shown.
-            xPractice = sqlComm.ExecuteScalar
+            xPractice = sqlComm.ExecuteScalar & ""
             con.Close()
             tbPracticeName.Text = xPractice
         End If

@@ -43,7 +43,7 @@ Public Class AddFormTests
     ''' <summary>Goes to a combo box, which fills its list on entering, and picks the item shown as text.</summary>
     Private Shared Function Pick(ByVal form As Form, ByVal box As String, ByVal item As String) As ComboBox
         Dim c = Ui.Field(Of ComboBox)(form, box)
-        c.Focus()
+        Assert.True(c.Focus())
         Application.DoEvents()
         c.SelectedIndex = c.FindStringExact(item)
         Return c
@@ -156,5 +156,85 @@ Public Class AddFormTests
                End Sub)
         Assert.Empty(Ui.Messages)
         Assert.Equal("", Convert.ToString(Database.Query("SELECT tSurname FROM tblMHCP").Rows.Cast(Of DataRow).Single()(0)))
+    End Sub
+    <Fact>
+    Public Sub ValueListsShowTheirEntriesAndKeepTheChoice()
+        Ui.Run(Sub()
+                   Dim form = OpenAdd()
+                   Dim types = Pick(form, "cbType", "54- Dentist")
+                   Assert.Equal(7, types.Items.Count)
+                   Assert.Equal("14- General Practitioner", types.GetItemText(types.Items(0)))
+                   Dim language = Pick(form, "cbLanguage", "English")
+                   Assert.Equal({"English", "Afrikaans", "isiZulu", "isiXhosa", "Sesotho"}, language.Items.Cast(Of Object).Select(Function(i) language.GetItemText(i)).OrderBy(Function(t) t <> "English"))
+                   Type(form, "tbTitle", "Dr")
+                   Assert.Equal("54", types.Text)
+                   Assert.Equal("English", language.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GroupPracticeNoLooksUpThePracticeName()
+        Database.AddPractitioner("1000001", "Naidoo", "Naidoo Practice", "5555")
+        Database.AddPractitioner("1000002", "Smith", Nothing, "6666")
+        Ui.Run(Sub()
+                   Dim form = OpenAdd()
+                   Dim name = Ui.Field(Of TextBox)(form, "tbPracticeName")
+                   For Each number In {"5555", "7777", "5555", "6666"}
+                       Type(form, "tbGroupPracticeNo", number)
+                       Type(form, "tbPracticeNo", "1000003")
+                       Assert.Equal(If(number = "5555", "Naidoo Practice", ""), name.Text)
+                   Next
+               End Sub)
+    End Sub
+
+    Private Shared Function AddTypedPractitioner() As Long
+        Dim id = Database.AddPractitioner("1000001", "Naidoo", "Naidoo Practice", "5555")
+        Database.Query("UPDATE tblMHCP SET fk_Values_Dicipline = 54, tLanguage = 'English', dRegStartDate = @p0 WHERE id = @p1", #1/2/2020#, id)
+        Return id
+    End Function
+
+    <Fact>
+    Public Sub ViewShowsTheRecordReadOnly()
+        AddTypedPractitioner()
+        Ui.Run(Sub()
+                   Dim form = OpenView()
+                   Assert.Equal("View HCP", form.Text)
+                   Assert.Equal("Naidoo", Ui.Field(Of TextBox)(form, "tbSurname").Text)
+                   Assert.Equal("01/02/2020", Ui.Field(Of MaskedTextBox)(form, "mtbRegDate").Text)
+                   Assert.Equal("1 Main Road", Ui.Field(Of TextBox)(form, "tbPhyAd1").Text)
+                   Assert.True(Ui.Field(Of TextBox)(form, "tbSurname").ReadOnly)
+                   Assert.True(Ui.Field(Of MaskedTextBox)(form, "mtbRegDate").ReadOnly)
+                   Dim language = Ui.Field(Of ComboBox)(form, "cbLanguage")
+                   Assert.Equal("English", language.Text)
+                   Assert.False(language.Focus())
+                   Assert.False(Ui.Field(Of ToolStripMenuItem)(form, "ts_SaveRecord").Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EditSavesBothRowsStampedAndTurnsReadOnly()
+        Dim id = AddTypedPractitioner()
+        Ui.Run(Sub()
+                   Dim form = OpenView()
+                   Ui.Field(Of ToolStripMenuItem)(form, "ts_Edit").PerformClick()
+                   Assert.False(Ui.Field(Of TextBox)(form, "tbSurname").ReadOnly)
+                   Assert.Equal("54- Dentist", Ui.Field(Of ComboBox)(form, "cbType").Text)
+                   Type(form, "tbSurname", "Naidu")
+                   Pick(form, "cbLanguage", "Afrikaans")
+                   Ui.Field(Of TabControl)(form, "TabControl1").SelectedIndex = 2
+                   Application.DoEvents()
+                   Type(form, "tbPhyAd1", "2 Main Road")
+                   Save(form)
+                   Assert.True(Ui.Field(Of TextBox)(form, "tbSurname").ReadOnly)
+                   Assert.False(Ui.Field(Of ToolStripMenuItem)(form, "ts_SaveRecord").Visible)
+               End Sub)
+        Assert.Empty(Ui.Messages)
+        Dim practitioner = Database.Query("SELECT * FROM tblMHCP WHERE id = @p0", id).Rows(0)
+        Assert.Equal("Naidu", practitioner("tSurname"))
+        Assert.Equal("Afrikaans", practitioner("tLanguage"))
+        Assert.Equal(54L, practitioner("fk_Values_Dicipline"))
+        Assert.Equal(Environment.UserDomainName & "\" & Environment.UserName, practitioner("tLUPUser"))
+        Assert.InRange(CDate(practitioner("tLUPDate")), Now.AddMinutes(-1), Now)
+        Assert.Equal("2 Main Road", Database.Query("SELECT tPhAd1 FROM tblAddress WHERE id = @p0", practitioner("FK_AddressID")).Rows(0)(0))
     End Sub
 End Class
