@@ -59,9 +59,11 @@ Public Class frmHCPAdd
     End Sub
 
     Private Sub frmHCPAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Mono's bindings ignore the date boxes' format string, so their dates are formatted here.
+        ' Mono's bindings ignore the date boxes' format string, so their dates are formatted here,
+        ' and keep the focus in a box whose empty mask they can't parse, so that is no date.
         For Each box As MaskedTextBox In New MaskedTextBox() {mtbRegDate, mtbRegEndDate, mtbSusDate, mtbSusEndDate}
             AddHandler box.DataBindings("Text").Format, AddressOf DateBox_Format
+            AddHandler box.DataBindings("Text").Parse, AddressOf DateBox_Parse
         Next
         If Me.Text = "View HCP" Then
             SetAllReadOnly(Me)
@@ -92,6 +94,10 @@ Public Class frmHCPAdd
 
     Private Sub DateBox_Format(ByVal sender As Object, ByVal e As ConvertEventArgs)
         If TypeOf e.Value Is Date Then e.Value = CDate(e.Value).ToString("d")
+    End Sub
+
+    Private Sub DateBox_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If e.Value Like "  /  /" Then e.Value = DBNull.Value
     End Sub
 
     ''' <summary>

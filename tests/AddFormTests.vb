@@ -34,7 +34,7 @@ Public Class AddFormTests
     ''' <summary>Goes to a box, as a user tabbing in, and types into it; leaving it validates it.</summary>
     Private Shared Function Type(ByVal form As Form, ByVal box As String, ByVal text As String) As Control
         Dim c = Ui.Field(Of Control)(form, box)
-        c.Focus()
+        Assert.True(c.Focus())
         Application.DoEvents()
         c.Text = text
         Return c
@@ -58,6 +58,7 @@ Public Class AddFormTests
         Type(form, "tbPracticeNo", "1000001")
         Type(form, "tbPartnerNo", "01")
         Type(form, "mtbRegDate", "01/02/2020")
+        Type(form, "mtbRegEndDate", "")
         Type(form, "tbStatus", "Active")
         Pick(form, "cbProvince", "Gauteng")
         Pick(form, "cbPayMethod", "EFT")
