@@ -550,7 +550,8 @@ Public Class frmHCPAdd
         Dim tVar As String = DsHCP1.Tables("tblMHCP").Rows(0).Item("FK_Values_Dicipline").ToString
         Dim c As Integer
         TblValueListTableAdapter1.FillOnlyHCP(DsHCP1.tblValueList)
-        Dim dt As DataTable = DsHCP1.tblValueList
+        ' A copy of its own: the other value-list boxes refill DsHCP1.tblValueList while this one is bound.
+        Dim dt As DataTable = DsHCP1.tblValueList.Copy()
         If Not dt Is Nothing Then
             With Me.cbType
                 .DataSource = dt

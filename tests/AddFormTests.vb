@@ -190,7 +190,7 @@ Public Class AddFormTests
 
     Private Shared Function AddTypedPractitioner() As Long
         Dim id = Database.AddPractitioner("1000001", "Naidoo", "Naidoo Practice", "5555")
-        Database.Query("UPDATE tblMHCP SET fk_Values_Dicipline = 54, tLanguage = 'English', dRegStartDate = @p0 WHERE id = @p1", #1/2/2020#, id)
+        Database.Query("UPDATE tblMHCP SET fk_Values_Dicipline = 54, tLanguage = 'English', tProvince = 'Gauteng', tStatus = 'Active', dRegStartDate = @p0 WHERE id = @p1", #1/2/2020#, id)
         Return id
     End Function
 
@@ -225,7 +225,10 @@ Public Class AddFormTests
                    Ui.Field(Of TabControl)(form, "TabControl1").SelectedIndex = 2
                    Application.DoEvents()
                    Type(form, "tbPhyAd1", "2 Main Road")
+                   Ui.Field(Of TabControl)(form, "TabControl1").SelectedIndex = 0
+                   Application.DoEvents()
                    Save(form)
+                   Assert.Equal("54", Ui.Field(Of ComboBox)(form, "cbType").Text)
                    Assert.True(Ui.Field(Of TextBox)(form, "tbSurname").ReadOnly)
                    Assert.False(Ui.Field(Of ToolStripMenuItem)(form, "ts_SaveRecord").Visible)
                End Sub)
