@@ -209,6 +209,7 @@ Public Class frmHCPAdd
             .DisplayMember = Nothing
         End With
         Me.cbType.Text = Trim(C)
+        MandatoryField(sender)
 
     End Sub
 
