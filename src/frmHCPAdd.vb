@@ -59,12 +59,14 @@ Public Class frmHCPAdd
     End Sub
 
     Private Sub frmHCPAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Mono's bindings ignore the date boxes' format string, so their dates are formatted here,
-        ' and keep the focus in a box whose empty mask they can't parse, so that is no date.
+        ' Mono's bindings ignore the date boxes' format string, so their dates are formatted here.
+        ' Nor can they parse an empty box (or date mask) into a number or date, and then keep the
+        ' focus in it and the form open, so that is no value.
         For Each box As MaskedTextBox In New MaskedTextBox() {mtbRegDate, mtbRegEndDate, mtbSusDate, mtbSusEndDate}
             AddHandler box.DataBindings("Text").Format, AddressOf DateBox_Format
-            AddHandler box.DataBindings("Text").Parse, AddressOf DateBox_Parse
+            AddHandler box.DataBindings("Text").Parse, AddressOf EmptyBox_Parse
         Next
+        AddHandler cbType.DataBindings("Text").Parse, AddressOf EmptyBox_Parse
         If Me.Text = "View HCP" Then
             SetAllReadOnly(Me)
             'Set the Edit record toolstrip to visible....
@@ -96,8 +98,8 @@ Public Class frmHCPAdd
         If TypeOf e.Value Is Date Then e.Value = CDate(e.Value).ToString("d")
     End Sub
 
-    Private Sub DateBox_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
-        If e.Value Like "  /  /" Then e.Value = DBNull.Value
+    Private Sub EmptyBox_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If e.Value = "" Or e.Value Like "  /  /" Then e.Value = DBNull.Value
     End Sub
 
     ''' <summary>

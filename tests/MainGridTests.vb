@@ -205,9 +205,13 @@ Public Class MainGridTests
     End Sub
 
     <Fact>
-    Public Sub QuitClosesGrid()
+    Public Sub QuitClosesEitherForm()
         Ui.Run(Sub()
                    Dim grid = ShowGrid()
+                   Ui.Field(Of ToolStripMenuItem)(grid, "ts_AddNew").PerformClick()
+                   Dim add = Ui.OpenForm(Of HCPdll.frmHCPAdd)()
+                   Ui.Field(Of ToolStripMenuItem)(add, "ts_Quit").PerformClick()
+                   Assert.True(add.IsDisposed)
                    Ui.Field(Of ToolStripMenuItem)(grid, "ts_Quit").PerformClick()
                    Assert.True(grid.IsDisposed)
                End Sub)
