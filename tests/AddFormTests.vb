@@ -1,32 +1,13 @@
 ''' <summary>The add, view and edit jobs, through frmHCPAdd as frmHCPMainGrid opens it.</summary>
 <Collection("HCPdll")>
 Public Class AddFormTests
-    Implements IDisposable
+    Inherits UiTests
 
-    Public Sub New()
-        Database.Clear()
-        Ui.Messages.Clear()
-        Ui.Answers.Clear()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Ui.Run(AddressOf Ui.CloseAll)
-    End Sub
-
-    ''' <summary>Maintenance > Add new HCP on a shown grid.</summary>
-    Private Shared Function OpenAdd() As HCPdll.frmHCPAdd
+    ''' <summary>Opens frmHCPAdd from a shown grid with ts_AddNew (Add new HCP) or cmView (View/Edit the current row).</summary>
+    Private Shared Function Open(ByVal item As String) As HCPdll.frmHCPAdd
         Dim grid As New HCPdll.frmHCPMainGrid
         grid.Show()
-        Ui.Field(Of ToolStripMenuItem)(grid, "ts_AddNew").PerformClick()
-        Application.DoEvents()
-        Return Ui.OpenForm(Of HCPdll.frmHCPAdd)()
-    End Function
-
-    ''' <summary>Opens the grid's current row with View/Edit.</summary>
-    Private Shared Function OpenView() As HCPdll.frmHCPAdd
-        Dim grid As New HCPdll.frmHCPMainGrid
-        grid.Show()
-        Ui.Field(Of ToolStripMenuItem)(grid, "cmView").PerformClick()
+        Ui.Field(Of ToolStripMenuItem)(grid, item).PerformClick()
         Application.DoEvents()
         Return Ui.OpenForm(Of HCPdll.frmHCPAdd)()
     End Function
@@ -77,7 +58,7 @@ Public Class AddFormTests
     <Fact>
     Public Sub AddsAddressThenPractitionerAndTurnsReadOnly()
         Ui.Run(Sub()
-                   Dim form = OpenAdd()
+                   Dim form = Open("ts_AddNew")
                    FillIn(form)
                    Save(form)
                    Assert.False(Ui.Field(Of ToolStripMenuItem)(form, "ts_SaveRecord").Visible)
@@ -99,7 +80,7 @@ Public Class AddFormTests
     <Fact>
     Public Sub SaveWithAnErrorLeftOnABoxWritesNothing()
         Ui.Run(Sub()
-                   Dim form = OpenAdd()
+                   Dim form = Open("ts_AddNew")
                    FillIn(form)
                    Ui.Field(Of TabControl)(form, "TabControl1").SelectedIndex = 0
                    Type(form, "tbPracticeNo", "12345678")
@@ -123,7 +104,7 @@ Public Class AddFormTests
     <Fact>
     Public Sub NumberBoxesMustBeNumericAndShortEnough()
         Ui.Run(Sub()
-                   Dim form = OpenAdd()
+                   Dim form = Open("ts_AddNew")
                    For Each box In {"tbPracticeNo", "tbGroupPracticeNo"}
                        Assert.Equal("Field Lentgh is only 7 long.", ErrorAfterLeaving(form, box, "12345678"))
                        Assert.Equal("Field must contain numeric digits", ErrorAfterLeaving(form, box, "12a"))
@@ -137,7 +118,7 @@ Public Class AddFormTests
     <Fact>
     Public Sub MandatoryAndDateBoxesAreChecked()
         Ui.Run(Sub()
-                   Dim form = OpenAdd()
+                   Dim form = Open("ts_AddNew")
                    Assert.Equal("Mandatory Field - Can not be blank", ErrorAfterLeaving(form, "tbStatus", ""))
                    Assert.Equal("", ErrorAfterLeaving(form, "tbStatus", "Active"))
                    Type(form, "tbGroupPracticeNo", "5555")
@@ -152,7 +133,7 @@ Public Class AddFormTests
     <Fact>
     Public Sub NamesMayBeBlankOnlyWithAGroupPracticeNo()
         Ui.Run(Sub()
-                   Dim form = OpenAdd()
+                   Dim form = Open("ts_AddNew")
                    For Each box In {"tbSurname", "tbInnitials", "tbTitle"}
                        Assert.Equal("Mandatory Field - Can not be blank", ErrorAfterLeaving(form, box, ""))
                    Next
@@ -165,7 +146,7 @@ Public Class AddFormTests
     <Fact>
     Public Sub ValueListsShowTheirEntriesAndKeepTheChoice()
         Ui.Run(Sub()
-                   Dim form = OpenAdd()
+                   Dim form = Open("ts_AddNew")
                    Dim types = Pick(form, "cbType", "54- Dentist")
                    Assert.Equal(7, types.Items.Count)
                    Assert.Equal("14- General Practitioner", types.GetItemText(types.Items(0)))
@@ -182,7 +163,7 @@ Public Class AddFormTests
         Database.AddPractitioner("1000001", "Naidoo", "Naidoo Practice", "5555")
         Database.AddPractitioner("1000002", "Smith", Nothing, "6666")
         Ui.Run(Sub()
-                   Dim form = OpenAdd()
+                   Dim form = Open("ts_AddNew")
                    Dim name = Ui.Field(Of TextBox)(form, "tbPracticeName")
                    For Each number In {"5555", "7777", "5555", "6666"}
                        Type(form, "tbGroupPracticeNo", number)
@@ -202,7 +183,7 @@ Public Class AddFormTests
     Public Sub ViewShowsTheRecordReadOnly()
         AddTypedPractitioner()
         Ui.Run(Sub()
-                   Dim form = OpenView()
+                   Dim form = Open("cmView")
                    Assert.Equal("View HCP", form.Text)
                    Assert.Equal("Naidoo", Ui.Field(Of TextBox)(form, "tbSurname").Text)
                    Assert.Equal("01/02/2020", Ui.Field(Of MaskedTextBox)(form, "mtbRegDate").Text)
@@ -220,7 +201,7 @@ Public Class AddFormTests
     Public Sub EditSavesBothRowsStampedAndTurnsReadOnly()
         Dim id = AddTypedPractitioner()
         Ui.Run(Sub()
-                   Dim form = OpenView()
+                   Dim form = Open("cmView")
                    Ui.Field(Of ToolStripMenuItem)(form, "ts_Edit").PerformClick()
                    Assert.False(Ui.Field(Of TextBox)(form, "tbSurname").ReadOnly)
                    Assert.Equal("54- Dentist", Ui.Field(Of ComboBox)(form, "cbType").Text)

@@ -163,6 +163,21 @@ Public Class Database
     End Sub
 End Class
 
+''' <summary>Tests through the forms: each starts on an empty database and closes its windows.</summary>
+Public MustInherit Class UiTests
+    Implements IDisposable
+
+    Public Sub New()
+        Database.Clear()
+        Ui.Messages.Clear()
+        Ui.Answers.Clear()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui.Run(AddressOf Ui.CloseAll)
+    End Sub
+End Class
+
 <CollectionDefinition("HCPdll")>
 Public Class HCPdllCollection
     Implements ICollectionFixture(Of Database)

@@ -1,17 +1,7 @@
 ''' <summary>The grid's jobs, through frmHCPMainGrid as the example shows it.</summary>
 <Collection("HCPdll")>
 Public Class MainGridTests
-    Implements IDisposable
-
-    Public Sub New()
-        Database.Clear()
-        Ui.Messages.Clear()
-        Ui.Answers.Clear()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Ui.Run(AddressOf Ui.CloseAll)
-    End Sub
+    Inherits UiTests
 
     Private Shared Function ShowGrid(Optional ByVal tag As String = Nothing) As HCPdll.frmHCPMainGrid
         Dim grid As New HCPdll.frmHCPMainGrid
