@@ -171,9 +171,9 @@ Public Class frmHCPAdd
         'Use the DsHCP1 table tblValueList and then use the LING Method (i.e. Where...and is equal too)
         'Then populate the combo box with the above critera 
         Dim dt As DataTable = DsHCP1.tblValueList
-        ' Setting DataSource below resets the selection, so the current index is kept and put back
-        ' when there was one.
-        Dim x As Integer = cbType.SelectedIndex
+        ' Setting DataSource below resets the selection, so the code the box holds (its text once
+        ' cbType_Validating has unbound the list) is kept and its entry selected again.
+        Dim x As Object = If(cbType.SelectedValue, cbType.Text)
         'Check that the DS Table is not empty - i.e. Nothing
         If Not dt Is Nothing Then
             With Me.cbType
@@ -183,8 +183,8 @@ Public Class frmHCPAdd
                 .DisplayMember = "tPickList"
                 'this shoulf be the Title of the Dr or Multi if PHC -1 Cannot leave blank
             End With
-            If x > -1 Then
-                cbType.SelectedIndex = x
+            If x <> "" Then
+                cbType.SelectedValue = x
             End If
         Else
             cbType.Text = "Nothing in the array"

@@ -60,6 +60,8 @@ Public Class AddFormTests
         Ui.Run(Sub()
                    Dim form = Open("ts_AddNew")
                    FillIn(form)
+                   Ui.Field(Of TabControl)(form, "TabControl1").SelectedIndex = 0
+                   Application.DoEvents()
                    Save(form)
                    Assert.False(Ui.Field(Of ToolStripMenuItem)(form, "ts_SaveRecord").Visible)
                    Assert.True(Ui.Field(Of TextBox)(form, "tbSurname").ReadOnly)
@@ -207,13 +209,14 @@ Public Class AddFormTests
                    Assert.Equal("54- Dentist", Ui.Field(Of ComboBox)(form, "cbType").Text)
                    Type(form, "tbSurname", "Naidu")
                    Pick(form, "cbLanguage", "Afrikaans")
+                   Pick(form, "cbType", "86- Psychologist")
                    Ui.Field(Of TabControl)(form, "TabControl1").SelectedIndex = 2
                    Application.DoEvents()
                    Type(form, "tbPhyAd1", "2 Main Road")
                    Ui.Field(Of TabControl)(form, "TabControl1").SelectedIndex = 0
                    Application.DoEvents()
                    Save(form)
-                   Assert.Equal("54", Ui.Field(Of ComboBox)(form, "cbType").Text)
+                   Assert.Equal("86", Ui.Field(Of ComboBox)(form, "cbType").Text)
                    Assert.True(Ui.Field(Of TextBox)(form, "tbSurname").ReadOnly)
                    Assert.False(Ui.Field(Of ToolStripMenuItem)(form, "ts_SaveRecord").Visible)
                End Sub)
@@ -221,7 +224,7 @@ Public Class AddFormTests
         Dim practitioner = Database.Query("SELECT * FROM tblMHCP WHERE id = @p0", id).Rows(0)
         Assert.Equal("Naidu", practitioner("tSurname"))
         Assert.Equal("Afrikaans", practitioner("tLanguage"))
-        Assert.Equal(54L, practitioner("fk_Values_Dicipline"))
+        Assert.Equal(86L, practitioner("fk_Values_Dicipline"))
         Assert.Equal(Environment.UserDomainName & "\" & Environment.UserName, practitioner("tLUPUser"))
         Assert.InRange(CDate(practitioner("tLUPDate")), Now.AddMinutes(-1), Now)
         Assert.Equal("2 Main Road", Database.Query("SELECT tPhAd1 FROM tblAddress WHERE id = @p0", practitioner("FK_AddressID")).Rows(0)(0))
