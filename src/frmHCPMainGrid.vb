@@ -126,6 +126,8 @@ Public Class frmHCPMainGrid
 
     Private Sub RefreshGrid()
         Me.BindingContext(LstViewHCPBindingSource.DataSource, "lstViewHCP").EndCurrentEdit()
+        ' A cell left open for editing would keep the grid from showing the reloaded rows.
+        DataGridView1.EndEdit()
         DsHCP.EnforceConstraints = False
         ' ClearBeforeFill is set, so the table is emptied before it is reloaded.
         TblMHCPTableAdapter1.FillByDisplayName(DsHCP.tblMHCP)

@@ -43,9 +43,12 @@ Public Class MainGridTests
         Database.AddPractitioner("1000001", "Naidoo")
         Ui.Run(Sub()
                    Dim grid = ShowGrid()
+                   Dim view = Ui.Field(Of DataGridView)(grid, "DataGridView1")
                    Database.AddPractitioner("1000002", "Smith")
+                   view.CurrentCell = view.Rows(0).Cells("TSurnameDataGridViewTextBoxColumn")
+                   Assert.True(view.BeginEdit(True))
                    Ui.Field(Of ToolStripMenuItem)(grid, "ts_Refresh").PerformClick()
-                   Assert.Equal({"1000001", "1000002"}, PracNos(Ui.Field(Of DataGridView)(grid, "DataGridView1")).OrderBy(Function(s) s))
+                   Assert.Equal({"1000001", "1000002"}, PracNos(view).OrderBy(Function(s) s))
                End Sub)
     End Sub
 
