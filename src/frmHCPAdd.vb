@@ -6,6 +6,8 @@ Public Class frmHCPAdd
         Dim tblAdd As Data.DataRow
         Dim tblMHCP As Data.DataRow
         Dim xAdd As Integer
+        ' Each save checks afresh, so a box that an earlier save flagged no longer blocks it once filled in.
+        xErr = ""
         ValidateMandatoryItems()
         ' Moving the focus raises Validating on the control that still has it (Mono's Validate
         ' does nothing), so its value and error state are set before the checks below.
@@ -45,6 +47,10 @@ Public Class frmHCPAdd
 
             Catch ex As Exception
                 MsgBox("Ooops - " & ex.Message.ToUpper)
+                ' The form stays open to save again; the failed update marked its row in error.
+                tblAdd.ClearErrors()
+                tblMHCP.ClearErrors()
+                Exit Sub
             End Try
 
             'Set the Save Button Tab Page to invisible -Noly required when an edit or update is performed
@@ -115,32 +121,33 @@ Public Class frmHCPAdd
         Dim xReg1 As Date
         Dim xSus As Date
         Dim xSus1 As Date
-        'Ensure that the mask boxes contain a proper Date structure
-        If mtbRegDate.Text Like "  /  /" Then
-            xReg = #1/1/1900#
-        Else
-            xReg = mtbRegDate.Text
-        End If
-        If mtbRegEndDate.Text Like "  /  /" Then
-            xReg1 = #1/1/1900#
-        Else
-            xReg1 = mtbRegEndDate.Text
-        End If
-        If mtbSusDate.Text Like "  /  /" Then
-            xSus = #1/1/1900#
-        Else
-            xSus = mtbSusDate.Text
-        End If
-        If mtbSusEndDate.Text Like "  /  /" Then
-            xSus1 = #1/1/1900#
-        Else
-            xSus1 = mtbSusEndDate.Text
-        End If
-        'Place the Date Last Updated and the Date Last Updated By into the DB
-        TextBox2.Text = Now.ToString    'Date Last Updated
-
-        'Place backend Edit in here - Save the Mofied Record into the Dataset and Update the DB parent to child order dependent
+        ' A half-typed date can't be converted; that is reported below as a failed save is.
         Try
+            'Ensure that the mask boxes contain a proper Date structure
+            If mtbRegDate.Text Like "  /  /" Then
+                xReg = #1/1/1900#
+            Else
+                xReg = mtbRegDate.Text
+            End If
+            If mtbRegEndDate.Text Like "  /  /" Then
+                xReg1 = #1/1/1900#
+            Else
+                xReg1 = mtbRegEndDate.Text
+            End If
+            If mtbSusDate.Text Like "  /  /" Then
+                xSus = #1/1/1900#
+            Else
+                xSus = mtbSusDate.Text
+            End If
+            If mtbSusEndDate.Text Like "  /  /" Then
+                xSus1 = #1/1/1900#
+            Else
+                xSus1 = mtbSusEndDate.Text
+            End If
+            'Place the Date Last Updated and the Date Last Updated By into the DB
+            TextBox2.Text = Now.ToString    'Date Last Updated
+
+            'Place backend Edit in here - Save the Mofied Record into the Dataset and Update the DB parent to child order dependent
             ' Rows(0) is the record loaded by FillByID in view mode.
             TblAddressBindingSource.EndEdit()
             TblAddressTableAdapter1.Update(DsHCP1.tblAddress)
@@ -150,6 +157,8 @@ Public Class frmHCPAdd
             TblMHCPTableAdapter1.Update(DsHCP1.tblMHCP)
         Catch ex As Exception
             MsgBox("Ooops - " & ex.Message)
+            ' The form stays editable, so the edits can be saved again.
+            Exit Sub
         End Try
         'Set the Save Button Tab Page to invisible -Noly required when an edit or update is performed
         ts_SaveRecord.Visible = False

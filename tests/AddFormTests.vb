@@ -80,20 +80,50 @@ Public Class AddFormTests
         Assert.InRange(CDate(practitioner("tLUPDate")), Now.AddMinutes(-1), Now)
     End Sub
     <Fact>
-    Public Sub SaveWithAnErrorLeftOnABoxWritesNothing()
+    Public Sub SaveWaitsUntilNoErrorShows()
         Ui.Run(Sub()
                    Dim form = Open("ts_AddNew")
                    FillIn(form)
-                   Ui.Field(Of TabControl)(form, "TabControl1").SelectedIndex = 0
+                   Dim pages = Ui.Field(Of TabControl)(form, "TabControl1")
+                   Type(form, "tbPhyAd1", "")
+                   pages.SelectedIndex = 0
                    Type(form, "tbPracticeNo", "12345678")
                    Type(form, "tbPartnerNo", "02")
                    Type(form, "tbStatus", "Active")
                    Save(form)
+                   Type(form, "tbPracticeNo", "1000001")
+                   pages.SelectedIndex = 2
+                   Save(form)
                    Assert.True(Ui.Field(Of ToolStripMenuItem)(form, "ts_SaveRecord").Visible)
+                   Assert.Empty(Database.Query("SELECT id FROM tblMHCP").Rows)
+                   ' Filling the empty address line in, no other box left, is enough to save.
+                   Type(form, "tbPhyAd1", "1 Main Road")
+                   Save(form)
                End Sub)
-        Assert.Equal({"Errors must be corrected before the record can be saved"}, Ui.Messages)
-        Assert.Empty(Database.Query("SELECT id FROM tblAddress").Rows)
-        Assert.Empty(Database.Query("SELECT id FROM tblMHCP").Rows)
+        Assert.Equal(Enumerable.Repeat("Errors must be corrected before the record can be saved", 2), Ui.Messages)
+        Assert.Equal("1000001", Database.Query("SELECT nPracNo FROM tblMHCP").Rows.Cast(Of DataRow).Single()(0))
+        Assert.Equal("1 Main Road", Database.Query("SELECT tPhAd1 FROM tblAddress").Rows.Cast(Of DataRow).Single()(0))
+    End Sub
+
+    <Fact>
+    Public Sub FailedAddStaysOpenToSaveAgain()
+        Ui.Run(Sub()
+                   Dim form = Open("ts_AddNew")
+                   Ui.Field(Of TabControl)(form, "TabControl1").SelectedIndex = 2
+                   Application.DoEvents()
+                   ' Saved from Contact Information alone, the practitioner has no practice number, which the database refuses.
+                   Type(form, "tbPhyAd1", "1 Main Road")
+                   Save(form)
+                   Assert.True(Ui.Field(Of ToolStripMenuItem)(form, "ts_SaveRecord").Visible)
+                   Assert.False(Ui.Field(Of TextBox)(form, "tbPhyAd1").ReadOnly)
+                   Ui.Field(Of TabControl)(form, "TabControl1").SelectedIndex = 0
+                   FillIn(form)
+                   Save(form)
+                   Assert.False(Ui.Field(Of ToolStripMenuItem)(form, "ts_SaveRecord").Visible)
+               End Sub)
+        Assert.StartsWith("Ooops - ", Ui.Messages.Single())
+        Assert.Equal(1, Database.Query("SELECT id FROM tblAddress").Rows.Count)
+        Assert.Equal("1000001", Database.Query("SELECT nPracNo FROM tblMHCP").Rows.Cast(Of DataRow).Single()(0))
     End Sub
 
     Private Shared Function ErrorAfterLeaving(ByVal form As Form, ByVal box As String, ByVal text As String) As String
@@ -228,5 +258,23 @@ Public Class AddFormTests
         Assert.Equal(Environment.UserDomainName & "\" & Environment.UserName, practitioner("tLUPUser"))
         Assert.InRange(CDate(practitioner("tLUPDate")), Now.AddMinutes(-1), Now)
         Assert.Equal("2 Main Road", Database.Query("SELECT tPhAd1 FROM tblAddress WHERE id = @p0", practitioner("FK_AddressID")).Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub EditWithAHalfTypedDateStaysEditable()
+        Dim id = AddTypedPractitioner()
+        Ui.Run(Sub()
+                   Dim form = Open("cmView")
+                   Ui.Field(Of ToolStripMenuItem)(form, "ts_Edit").PerformClick()
+                   Dim endDate = Type(form, "mtbRegEndDate", "12/0")
+                   Save(form)
+                   Assert.True(Ui.Field(Of ToolStripMenuItem)(form, "ts_SaveRecord").Visible)
+                   Assert.False(CType(endDate, MaskedTextBox).ReadOnly)
+                   Type(form, "mtbRegEndDate", "12/31/2030")
+                   Save(form)
+                   Assert.False(Ui.Field(Of ToolStripMenuItem)(form, "ts_SaveRecord").Visible)
+               End Sub)
+        Assert.StartsWith("Ooops - ", Ui.Messages.Single())
+        Assert.Equal(#12/31/2030#, Database.Query("SELECT dRegEndDate FROM tblMHCP WHERE id = @p0", id).Rows(0)(0))
     End Sub
 End Class
