@@ -249,8 +249,11 @@ Public Class frmHCPAdd
             con.Open()
             ' With no matching group practice (Nothing) or no name (DBNull) the name box is cleared.
             ' When several rows match, the first row's name is shown.
-            xPractice = sqlComm.ExecuteScalar & ""
-            con.Close()
+            Try
+                xPractice = sqlComm.ExecuteScalar & ""
+            Finally
+                con.Close()
+            End Try
             tbPracticeName.Text = xPractice
         End If
     End Sub
@@ -619,7 +622,7 @@ Public Class frmHCPAdd
                         ErrorProvider1.SetError(myCtrl, "Mandatory Field")
                         xErr = "Error"
                     End If
-                ElseIf tStr.Contains("ComboBox") = "ComboBox" Then
+                ElseIf tStr.Contains("ComboBox") = True Then
                     If Len(myCtrl.Text) < 1 Then
                         ErrorProvider1.SetError(myCtrl, "Mandatory Field")
                         xErr = "Error"
