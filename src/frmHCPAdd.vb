@@ -118,9 +118,9 @@ Public Class frmHCPAdd
 
     Private Sub SaveEditedRecord()
         Dim xReg As Date
-        Dim xReg1 As Date
+        Dim xRegEnd As Date
         Dim xSus As Date
-        Dim xSus1 As Date
+        Dim xSusEnd As Date
         ' A half-typed date can't be converted; that is reported below as a failed save is.
         Try
             'Ensure that the mask boxes contain a proper Date structure
@@ -130,9 +130,9 @@ Public Class frmHCPAdd
                 xReg = mtbRegDate.Text
             End If
             If mtbRegEndDate.Text Like "  /  /" Then
-                xReg1 = #1/1/1900#
+                xRegEnd = #1/1/1900#
             Else
-                xReg1 = mtbRegEndDate.Text
+                xRegEnd = mtbRegEndDate.Text
             End If
             If mtbSusDate.Text Like "  /  /" Then
                 xSus = #1/1/1900#
@@ -140,9 +140,9 @@ Public Class frmHCPAdd
                 xSus = mtbSusDate.Text
             End If
             If mtbSusEndDate.Text Like "  /  /" Then
-                xSus1 = #1/1/1900#
+                xSusEnd = #1/1/1900#
             Else
-                xSus1 = mtbSusEndDate.Text
+                xSusEnd = mtbSusEndDate.Text
             End If
             'Place the Date Last Updated and the Date Last Updated By into the DB
             TextBox2.Text = Now.ToString    'Date Last Updated
@@ -182,7 +182,7 @@ Public Class frmHCPAdd
         Dim dt As DataTable = DsHCP1.tblValueList
         ' Setting DataSource below resets the selection, so the code the box holds (its text once
         ' cbType_Validating has unbound the list) is kept and its entry selected again.
-        Dim x As Object = If(cbType.SelectedValue, cbType.Text)
+        Dim xCode As Object = If(cbType.SelectedValue, cbType.Text)
         'Check that the DS Table is not empty - i.e. Nothing
         If Not dt Is Nothing Then
             With Me.cbType
@@ -192,8 +192,8 @@ Public Class frmHCPAdd
                 .DisplayMember = "tPickList"
                 'this shoulf be the Title of the Dr or Multi if PHC -1 Cannot leave blank
             End With
-            If x <> "" Then
-                cbType.SelectedValue = x
+            If xCode <> "" Then
+                cbType.SelectedValue = xCode
             End If
         Else
             cbType.Text = "Nothing in the array"

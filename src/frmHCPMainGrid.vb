@@ -170,8 +170,8 @@ Public Class frmHCPMainGrid
     Private Sub DeleteMultipleRows()
         Dim XRemovedPracsCount As Integer
         Dim xSelectedRow As DataGridViewRow
-        Dim xDeletedpracLICNO As Integer
-        Dim xDeletedpracAECNO As Integer
+        Dim xDeletedPracID As Integer
+        Dim xDeletedAddressID As Integer
         Dim xAnswer As MsgBoxResult
         xAnswer = MsgBox("Are you sure you want to delete the selected record?", MsgBoxStyle.OkCancel, "Delete Record")
 
@@ -181,10 +181,10 @@ Public Class frmHCPMainGrid
             For Each xSelectedRow In DataGridView1.SelectedRows
                 XRemovedPracsCount = DataGridView1.SelectedRows.Count
                 DataGridView1.Rows(xSelectedRow.Index).Selected = True
-                xDeletedpracLICNO = DataGridView1.Rows(xSelectedRow.Index).Cells(0).Value
-                xDeletedpracAECNO = DataGridView1.Rows(xSelectedRow.Index).Cells("FK_AddressID").Value
-                TblMHCPTableAdapter1.Delete(xDeletedpracLICNO)
-                TblAddressTableAdapter1.Delete(xDeletedpracAECNO)
+                xDeletedPracID = DataGridView1.Rows(xSelectedRow.Index).Cells(0).Value
+                xDeletedAddressID = DataGridView1.Rows(xSelectedRow.Index).Cells("FK_AddressID").Value
+                TblMHCPTableAdapter1.Delete(xDeletedPracID)
+                TblAddressTableAdapter1.Delete(xDeletedAddressID)
             Next
             ' Take the selected rows' data rows first, because each removal can rebuild the grid's
             ' rows and selection (Mono's grid does), so SelectedRows would miss rows or run past the end.
